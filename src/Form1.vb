@@ -1868,7 +1868,7 @@ checkserverthreetime:
     Private Sub Button14_Click_2(sender As Object, e As EventArgs)
 
         Me.Hide()
-        Form14.Show()
+        Form10.Show()
 
     End Sub
 
@@ -1919,7 +1919,7 @@ checkserverthreetime:
     Private Sub Button17_Click_1(sender As Object, e As EventArgs) Handles Button17.Click
 
         Me.Hide()
-        Form14.Show()
+        Form10.Show()
 
     End Sub
 

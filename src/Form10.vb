@@ -97,7 +97,7 @@ Public Class Form10
         Form16.Close()
         TextBox1.Text = ""
         Me.Close()
-        Form22.Show()
+        Form1.Show()
 
     End Sub
 

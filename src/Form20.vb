@@ -30,6 +30,6 @@ Public Class Form20
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Me.Close()
-        Form22.Show()
+        Form1.Show()
     End Sub
 End Class

@@ -1,6 +1,7 @@
 Imports System.IO
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
+    Dim index(999) As String
 
     ''' <summary>
     ''' Loads storeconfig.cfg into index and copies fixed slots into the form's text boxes and

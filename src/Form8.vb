@@ -13,6 +13,7 @@ Public Class Form8
   ''' </summary>
   Dim index(999) As String
   Dim clerkname As String
+  Const vbEsc As String = ChrW(27)
 
   Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
     Me.Close()

@@ -1,0 +1,7 @@
+Public Class Form23
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        Me.Close()
+        Form1.Show()
+    End Sub
+End Class
