@@ -35,6 +35,8 @@ Public Module Harness
         If isStarted Then Return
         isStarted = True
         Process.Start("sh", Path.Combine(Top, "stubs", "hosts.sh")).WaitForExit()
+        ' A window manager, as on a desktop: the keypads' SendKeys go to the window it made active.
+        Process.Start("openbox")
         Try
             Using c As New Net.Sockets.TcpClient("127.0.0.1", 21)
             End Using
