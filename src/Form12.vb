@@ -2,7 +2,7 @@ Partial Public Class Form12
     Inherits System.Windows.Forms.Form
 
 
-    Dim index() As String
+    Dim index(999) As String
     Dim profit As String
 
     Private Sub Form12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -163,7 +163,7 @@ Partial Public Class Form12
     End Sub
 
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Form15.Close()
         Button4.Visible = False
         Dim Counter As Integer
@@ -2646,7 +2646,7 @@ nobreakdowncb04:
         TextBox2.Text = Format(RoundedValue, "0.00")
         RoundedValue = Convert.ToDecimal(TextBox4.Text)
         TextBox4.Text = Format(RoundedValue, "0.00")
-        TextBox10.Text = TextBox2.Text - TextBox4.Text - Convert.ToDecimal(TextBox13.Text) - Convert.ToDecimal(TextBox124.Text)
+        TextBox10.Text = TextBox2.Text - TextBox4.Text - Convert.ToDecimal(TextBox13.Text) - Convert.ToDecimal(TextBox124.Text) - Convert.ToDecimal(TextBox156.Text)
         RoundedValue = Convert.ToDecimal(TextBox10.Text)
         TextBox10.Text = Format(RoundedValue, "0.00")
         TextBox6.Text = TextBox10.Text / 5
@@ -3103,13 +3103,13 @@ nobreakdowncb04:
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
         Form15.Close()
         Form1.Show()
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If Form15.Visible = False Then
             Form15.Show()
         Else

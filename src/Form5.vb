@@ -528,4 +528,41 @@ Partial Public Class Form5
         ' fully filled.
         Visible = True
     End Sub
+
+    ''' <summary>
+    ''' Writes every box and checkbox back to the slot Form5_Load read it from ("Y" or "N" for a
+    ''' checkbox) and rewrites storeconfig.cfg with all other lines kept in place, as Form6 does.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        For n As Integer = 1 To 73
+            If n <= 36 Then
+                index(150 + n) = Controls.Find("TextBox" & n, True)(0).Text
+            ElseIf n >= 38 And n <= 46 Then
+                index(176 + n) = Controls.Find("TextBox" & n, True)(0).Text
+            ElseIf n >= 47 And n <= 58 Then
+                index(n) = Controls.Find("TextBox" & n, True)(0).Text
+            ElseIf n >= 59 Then
+                index(164 + n) = Controls.Find("TextBox" & n, True)(0).Text
+            End If
+        Next
+        For n As Integer = 1 To 112
+            index(300 + n) = If(CType(Controls.Find("CheckBox" & n, True)(0), CheckBox).Checked, "Y", "N")
+        Next
+        My.Computer.FileSystem.DeleteFile("storeconfig.cfg")
+        Dim w As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("storeconfig.cfg", True)
+        For counter As Integer = 1 To 998
+            w.WriteLine(index(counter))
+        Next
+        w.Close()
+        Close()
+        Form1.Show()
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If Form15.Visible = False Then
+            Form15.Show()
+        Else
+            Form15.Close()
+        End If
+    End Sub
 End Class

@@ -147,6 +147,27 @@ Public Module Harness
         Return If(Shown.Count = 0, "", Shown(Shown.Count - 1))
     End Function
 
+    ' The program's forms (default instances of the UI thread); use inside a step only.
+    Friend ReadOnly Property F As BarberShop.My.MyProject.MyForms
+        Get
+            Return BarberShop.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Lays storeconfig.cfg anew from the test data, with the given line numbers set to values.
+    Public Sub Configure(ParamArray lines() As Object)
+        Dim cfg = File.ReadAllLines(Path.Combine(Top, "tests", "data", "storeconfig.cfg"))
+        For i = 0 To lines.Length - 1 Step 2
+            cfg(lines(i) - 1) = lines(i + 1)
+        Next
+        File.WriteAllLines(Path.Combine(Store, "storeconfig.cfg"), cfg)
+    End Sub
+
+    ' Writes a file on the FTP stand-in, under web/sales/.
+    Public Sub OnServer(name As String, ParamArray lines() As String)
+        File.WriteAllLines(Path.Combine(Server, name), lines)
+    End Sub
+
     Public Function Today() As String
         Return Date.Now.ToString("ddMMyyyy")
     End Function

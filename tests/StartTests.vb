@@ -4,8 +4,8 @@ Public Class StartTests
     Public Sub ConfiguredStoreStartsUpAndIsRefusedAtTheLicenceCheck()
         Act(Sub() Assert.Equal("", BarberShop.My.MyProject.Forms.Form1.TextBox8.Text))
         Dim month = Date.Now.ToString("MMyyyy")
-        For Each f In {"sales/" & Today() & ".overview", "sales/" & Today() & ".breakdown", "loggedin/clerk4.logged", "loggedin/clerk4time" & month & ".logged", "bonus/staff4" & month & ".txt", "stockreplenishmentcost/stock" & month & ".txt"}
-            Assert.True(File.Exists(Path.Combine(Store, f)), f)
+        For Each name In {"sales/" & Today() & ".overview", "sales/" & Today() & ".breakdown", "loggedin/clerk4.logged", "loggedin/clerk4time" & month & ".logged", "bonus/staff4" & month & ".txt", "stockreplenishmentcost/stock" & month & ".txt"}
+            Assert.True(File.Exists(Path.Combine(Store, name)), name)
         Next
         For Each d In {"customers", "cashdrops", "nosale", "notepad", "clerkbreakdown"}
             Assert.True(Directory.Exists(Path.Combine(Store, d)), d)
