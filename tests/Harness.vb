@@ -114,7 +114,7 @@ Public Module Harness
     ' Runs a step that must not throw.
     Public Sub Act(work As Action, ParamArray boxAnswers() As String)
         Dim ex = UI(work, boxAnswers)
-        If ex IsNot Nothing Then Throw New Exception("UI step failed", ex)
+        If ex IsNot Nothing Then Throw New Exception("UI step failed; boxes shown: " & String.Join(" | ", Shown), ex)
     End Sub
 
     Private Sub Answer(sender As Object, e As EventArgs)
