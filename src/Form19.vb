@@ -445,7 +445,7 @@ Again2:
             loggedinnow3 = DateTime.Now
 
             Button5.BackColor = Color.Green
-            Button5.Text = index(82) & Environment.NewLine & "has logged in."
+            Button5.Text = index(83) & Environment.NewLine & "has logged in."
             Button2.Visible = False
             Button3.Visible = False
             Button4.Visible = False

@@ -79,7 +79,10 @@ Public Module Harness
                                End Sub)
         pump.IsBackground = True
         pump.Start()
-        Application.Run()
+        ' The main menu's Exit ends the message loop with Application.Exit; the next step gets a new one.
+        Do
+            Application.Run()
+        Loop
     End Sub
 
     ' Runs a step on the UI thread with the given answers for its boxes (button text, or the
@@ -166,6 +169,21 @@ Public Module Harness
     ' Writes a file on the FTP stand-in, under web/sales/.
     Public Sub OnServer(name As String, ParamArray lines() As String)
         File.WriteAllLines(Path.Combine(Server, name), lines)
+    End Sub
+
+    ' The day's takings as a sale screen leaves them: sales/<ddMMyyyy>.overview in UTF-32.
+    Public Sub Takings(amount As String)
+        File.WriteAllText(Path.Combine(Store, "sales", Today() & ".overview"), amount, Text.Encoding.UTF32)
+    End Sub
+
+    ' Puts the day back as the start leaves it: no takings, no cash drops, nobody logged in.
+    Public Sub NewDay()
+        Configure()
+        Takings("0.00")
+        File.Delete(Path.Combine(Store, "cashdrops", "cashdrop" & Today() & ".info"))
+        For n = 1 To 4
+            File.WriteAllText(Path.Combine(Store, "loggedin", "clerk" & n & ".logged"), "")
+        Next
     End Sub
 
     Public Function Today() As String
