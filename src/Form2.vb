@@ -1,7 +1,4 @@
+' The Sale screen, opened from Form1's menu: the first commit holds nothing of what it shows.
 Public Class Form2
-
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
-        Form1.Show()
-    End Sub
+    Inherits PlainForm
 End Class

@@ -1,25 +1,14 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form9
-    Inherits System.Windows.Forms.Form
+    Inherits PlainForm
 
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Button11 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
-        '
-        'Button11
-        '
-        Me.Button11.BackColor = System.Drawing.Color.Red
-        Me.Button11.Image = Global.BarberShop.My.Resources.Resources.exit4
-        Me.Button11.Location = New System.Drawing.Point(884, 651)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(112, 66)
-        Me.Button11.TabIndex = 0
-        Me.Button11.UseVisualStyleBackColor = False
         '
         'Button1
         '
@@ -50,20 +39,14 @@ Partial Class Form9
         '
         'Form9
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1008, 730)
-        Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
         Me.Name = "Form9"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Barbershop - Manager Menu"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button

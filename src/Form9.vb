@@ -1,9 +1,5 @@
+' The manager menu: PlainForm's exit button back to Form1, and one button for each manager screen.
 Public Class Form9
-
-    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Me.Close()
-        Form1.Show()
-    End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()

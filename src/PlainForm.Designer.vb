@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form2
+Partial Class PlainForm
     Inherits System.Windows.Forms.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -18,13 +18,13 @@ Partial Class Form2
         Me.Button11.TabIndex = 0
         Me.Button11.UseVisualStyleBackColor = False
         '
-        'Form2
+        'PlainForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1008, 730)
         Me.Controls.Add(Me.Button11)
-        Me.Name = "Form2"
+        Me.Name = "PlainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Barbershop"
         Me.ResumeLayout(False)
