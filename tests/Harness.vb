@@ -150,6 +150,11 @@ Public Module Harness
         Return If(Shown.Count = 0, "", Shown(Shown.Count - 1))
     End Function
 
+    ' A box's text without its caption.
+    Public Function Body(shownBox As String) As String
+        Return shownBox.Split({": "}, 2, StringSplitOptions.None)(1)
+    End Function
+
     ' The program's forms (default instances of the UI thread); use inside a step only.
     Friend ReadOnly Property F As BarberShop.My.MyProject.MyForms
         Get

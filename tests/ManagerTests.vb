@@ -68,7 +68,7 @@ Public Class ManagerTests
     <Fact>
     Public Sub StorePasswordChangeUploadsTheNewPasswordUpperCased()
         Act(Sub() ChangePassword("secret", "newpass", "newpass"))
-        Assert.Equal("Store Configuration Password has been updated.", LastShown().Split({": "}, 2, StringSplitOptions.None)(1))
+        Assert.Equal("Store Configuration Password has been updated.", Body(LastShown()))
         Assert.Equal("NEWPASS", File.ReadAllLines(Path.Combine(Server, "passwords", "001.password"))(0))
         Act(Sub() Assert.True(F.Form1.Visible))
     End Sub

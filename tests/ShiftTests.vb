@@ -11,10 +11,6 @@ Public Class ShiftTests
         NewDay()
     End Sub
 
-    Private Function Body(text As String) As String
-        Return text.Split({": "}, 2, StringSplitOptions.None)(1)
-    End Function
-
     ' Form1's Cash Drop button and Staff 2's button.
     Private Sub OpenCashDrop()
         F.Form1.Show()

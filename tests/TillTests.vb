@@ -14,10 +14,6 @@ Public Class TillTests
         Next
     End Sub
 
-    Private Function Body(text As String) As String
-        Return text.Split({": "}, 2, StringSplitOptions.None)(1)
-    End Function
-
     <Fact>
     Public Sub NewCustomersAreSavedUploadedAndNumberedInTurn()
         For Each number In {"0011", "0012"}
