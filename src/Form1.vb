@@ -755,6 +755,7 @@ Continue_with_autoupdate2:
         If (iCount > 1) Then
             MsgBox("Barbershop software is already loaded, therefore this instance will close when you click 'OK'.")
             Application.Exit()
+            Exit Sub
         End If
 
         Me.Focus()
@@ -782,7 +783,7 @@ Continue_with_autoupdate2:
 
         Dim today As Date = Date.Today
 
-        Dim my_file As String = Replace([today], "/", "")
+        Dim my_file As String = today.ToString("ddMMyyyy")
 
 
         If System.IO.File.Exists("sales/" & my_file & ".overview") Then
@@ -1478,7 +1479,8 @@ Continue_with_autoupdate2:
             'upload todays sales overview to server as it may not exist due to non sales
             'today or clerks not logging out at the end of the day of trade.
 checkserverthreetime:
-            On Error GoTo checkserverthreetime
+            ' A failed upload is skipped: the files stay in sales/ and are sent again at the next upload.
+            On Error Resume Next
 
             Dim FTP20 As System.Net.FtpWebRequest = DirectCast(System.Net.WebRequest.Create("ftp://ftp." & index(1) & "/salesdata/" & index(5) & "/" & index(5) & thisday & ".overview"), System.Net.FtpWebRequest)
             FTP20.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -1497,9 +1499,10 @@ checkserverthreetime:
             st9.Write(buffer9, 0, buffer9.Length)
             st9.Close()
             st9.Dispose()
+            On Error GoTo 0
 
             Dim today As Date = Date.Today
-            Dim my_file As String = Replace([today], "/", "")
+            Dim my_file As String = today.ToString("ddMMyyyy")
             doubleround = 0
 
             Dim i As Integer = 1
@@ -1811,7 +1814,7 @@ checkserverthreetime:
 
         Dim x As String
         Dim today3 As Date = Date.Today
-        Dim my_file As String = Replace([today3], "/", "")
+        Dim my_file As String = today3.ToString("ddMMyyyy")
 
         If System.IO.File.Exists("sales/" & my_file & ".overview") Then
             x = My.Computer.FileSystem.ReadAllText("sales/" & my_file & ".overview", System.Text.Encoding.UTF32)

@@ -66,7 +66,12 @@ Public Class Form10
             DownLoadStream.Close()
 
         Catch ex As Exception
-
+            ' Without the store's password no code can be checked: back to the menu.
+            MsgBox("The store password could not be downloaded - please try again.")
+            TextBox1.Text = ""
+            Me.Close()
+            Form1.Show()
+            Exit Sub
         End Try
 
         Dim r As StreamReader = New StreamReader(index(5) + ".password")
@@ -190,7 +195,12 @@ Public Class Form10
                 DownLoadStream.Close()
 
             Catch ex As Exception
-
+                MsgBox("The store password could not be downloaded - please try again.")
+                TextBox1.Text = ""
+                Me.Close()
+                Form16.Close()
+                Form1.Show()
+                Exit Sub
             End Try
 
             Dim r As StreamReader = New StreamReader(index(5) + ".password")

@@ -85,7 +85,7 @@ Public Class Form13
         Todaystotalcashdrop = 0
 
         Dim DT As DateTime = DateTime.Today
-        Dim fn As String = Replace(DT, "/", "")
+        Dim fn As String = DT.ToString("ddMMyyyy")
 
         Dim n As Integer
         n = 1
@@ -222,7 +222,7 @@ Public Class Form13
         totalclerkNOW = TextBox3.Text
 
         Dim DT As DateTime = DateTime.Today
-        Dim fn As String = Replace(DT, "/", "")
+        Dim fn As String = DT.ToString("ddMMyyyy")
 
         Dim n As Integer
         n = 1
@@ -289,6 +289,8 @@ Public Class Form13
 
                 Thread.Sleep(200)
 
+                ' A failed upload is skipped: the local files keep the drop and go up whole at the next one.
+                On Error Resume Next
                 Dim request As System.Net.FtpWebRequest = DirectCast(WebRequest.Create("ftp://ftp." & index(1) & "cashdrops/" & index(5) & "/cashdrop" & index(5) & fn & ".info"), System.Net.FtpWebRequest)
                 request.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
                 request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -300,6 +302,7 @@ Public Class Form13
                 sourceStream.Write(fileContents, 0, fileContents.Length)
                 sourceStream.Close()
                 sourceStream.Dispose()
+                On Error GoTo 0
 
                 Dim PONumber As String
                 Dim DateTimeNow As DateTime
@@ -316,7 +319,7 @@ Public Class Form13
                 My.Computer.FileSystem.WriteAllText("sales/" & datebackup & ".breakdown", "Cash drop performed at " & timebackup & " by clerk " & clerkloggedon & " for value of £" & TextBox3.Text & ". Cashdrop reference number: " & PONumber & System.Environment.NewLine, True)
 
 cont:
-                On Error GoTo cont
+                On Error Resume Next
 
                 Dim request2 As System.Net.FtpWebRequest = DirectCast(WebRequest.Create("ftp://ftp." & index(1) & "/salesdata/" & index(5) & "/" & index(5) & datebackup & ".breakdown"), System.Net.FtpWebRequest)
                 request2.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")

@@ -65,6 +65,11 @@ Public Class Form17
             LocalFileStream.Close()
             ftpStream.Close()
         Catch ex As Exception
+            ' Without the current password none can be changed: back to the menu.
+            MsgBox("The store password could not be downloaded - please try again.")
+            Close()
+            Form1.Show()
+            Exit Sub
         End Try
 
         Dim sr As StreamReader = New StreamReader(index(5) + ".pw")
@@ -117,7 +122,7 @@ Public Class Form17
                     pwWriter.WriteLine(TextBox4.Text)
                     pwWriter.Close()
 
-On Error GoTo 0
+On Error GoTo notupdated
 'to connect store FTP to web server
                     ftpRequest = DirectCast(WebRequest.Create("ftp://ftp." + index(1) + "/passwords/" + index(5) + ".password"), FtpWebRequest)
                     ftpRequest.Credentials = New NetworkCredential("posvendor.example", "<FTP_PASSWORD>")
@@ -147,6 +152,12 @@ On Error GoTo 0
             End If
 
         End If
+        Exit Sub
 
+notupdated:
+        ' The upload failed: the password stays as it was, and no password file is left behind.
+        File.Delete(index(5) + ".pw")
+        File.Delete("newpw.pw")
+        MsgBox("Store Configuration Password has NOT been updated - please try again.")
     End Sub
 End Class

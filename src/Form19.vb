@@ -117,7 +117,8 @@ Public Class Form19
             MsgBox("You have logged in at: " & loggedinnow1)
 
 Again:
-            On Error GoTo Again
+            ' A failed upload is skipped: the local log keeps every line and goes up whole at the next one.
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk1time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -148,7 +149,7 @@ Again:
             Dim TIME As TimeSpan
             TIME = DateTime.Now.Subtract(date3)
 
-            Dim iHour As Integer = TIME.Hours
+            Dim iHour As Integer = TIME.Days * 24 + TIME.Hours
             Dim iMinute As Integer = TIME.Minutes
             Dim iSecond As Integer = TIME.Seconds
 
@@ -188,7 +189,7 @@ Again:
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
 Again2:
-            On Error GoTo Again2
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk1time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -283,7 +284,7 @@ Again2:
 
             Dim TIME As TimeSpan = DateTime.Now.Subtract(CLERK1)
 
-            hours1 = TIME.Hours
+            hours1 = TIME.Days * 24 + TIME.Hours
             mins1 = TIME.Minutes
             seco1 = TIME.Seconds
 
@@ -294,7 +295,7 @@ Again2:
 
             Dim TIME As TimeSpan = DateTime.Now.Subtract(CLERK2)
 
-            hours2 = TIME.Hours
+            hours2 = TIME.Days * 24 + TIME.Hours
             mins2 = TIME.Minutes
             seco2 = TIME.Seconds
 
@@ -304,7 +305,7 @@ Again2:
 
             Dim TIME As TimeSpan = DateTime.Now.Subtract(CLERK3)
 
-            hours3 = TIME.Hours
+            hours3 = TIME.Days * 24 + TIME.Hours
             mins3 = TIME.Minutes
             seco3 = TIME.Seconds
         End If
@@ -313,7 +314,7 @@ Again2:
 
             Dim TIME As TimeSpan = DateTime.Now.Subtract(CLERK4)
 
-            hours4 = TIME.Hours
+            hours4 = TIME.Days * 24 + TIME.Hours
             mins4 = TIME.Minutes
             seco4 = TIME.Seconds
         End If
@@ -461,7 +462,7 @@ Again2:
 
 
 Again:
-            On Error GoTo Again
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk4time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -491,7 +492,7 @@ Again:
             Dim TIME As TimeSpan
             TIME = DateTime.Now.Subtract(date3)
 
-            Dim iHour As Integer = TIME.Hours
+            Dim iHour As Integer = TIME.Days * 24 + TIME.Hours
             Dim iMinute As Integer = TIME.Minutes
             Dim iSecond As Integer = TIME.Seconds
 
@@ -524,10 +525,15 @@ Again:
             Button8.Visible = False
             Panel1.Visible = False
 
+            If CheckBox1.Checked = True Then
+                Dim myPrintDocument As New myPrinter()
+                myPrintDocument.prt10("Shift Report" & Environment.NewLine & Environment.NewLine & "Name: " & Environment.NewLine & index(83) & Environment.NewLine & Environment.NewLine & "Logged in: " & Environment.NewLine & date3 & Environment.NewLine & Environment.NewLine & "Logged out: " & Environment.NewLine & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift Length: " & Environment.NewLine & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine)
+            End If
+
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
 Again2:
-            On Error GoTo Again2
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk4time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -603,7 +609,7 @@ Again2:
             MsgBox("You have logged in at: " & loggedinnow3)
 
 Again:
-            On Error GoTo Again
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk3time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -633,7 +639,7 @@ Again:
             Dim TIME As TimeSpan
             TIME = DateTime.Now.Subtract(date3)
 
-            Dim iHour As Integer = TIME.Hours
+            Dim iHour As Integer = TIME.Days * 24 + TIME.Hours
             Dim iMinute As Integer = TIME.Minutes
             Dim iSecond As Integer = TIME.Seconds
 
@@ -665,10 +671,15 @@ Again:
             Button8.Visible = False
             Panel1.Visible = False
 
+            If CheckBox1.Checked = True Then
+                Dim myPrintDocument As New myPrinter()
+                myPrintDocument.prt10("Shift Report" & Environment.NewLine & Environment.NewLine & "Name: " & Environment.NewLine & index(82) & Environment.NewLine & Environment.NewLine & "Logged in: " & Environment.NewLine & date3 & Environment.NewLine & Environment.NewLine & "Logged out: " & Environment.NewLine & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift Length: " & Environment.NewLine & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine)
+            End If
+
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
 Again2:
-            On Error GoTo Again2
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk3time" & currmonth & curryear & ".logged")
 
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -747,7 +758,7 @@ Again2:
             MsgBox("You have logged in at: " & loggedinnow2)
 
 Again:
-            On Error GoTo Again
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk2time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -777,7 +788,7 @@ Again:
             Dim TIME As TimeSpan
             TIME = DateTime.Now.Subtract(date3)
 
-            Dim iHour As Integer = TIME.Hours
+            Dim iHour As Integer = TIME.Days * 24 + TIME.Hours
             Dim iMinute As Integer = TIME.Minutes
             Dim iSecond As Integer = TIME.Seconds
 
@@ -810,10 +821,15 @@ Again:
             Button8.Visible = False
             Panel1.Visible = False
 
+            If CheckBox1.Checked = True Then
+                Dim myPrintDocument As New myPrinter()
+                myPrintDocument.prt10("Shift Report" & Environment.NewLine & Environment.NewLine & "Name: " & Environment.NewLine & index(79) & Environment.NewLine & Environment.NewLine & "Logged in: " & Environment.NewLine & date3 & Environment.NewLine & Environment.NewLine & "Logged out: " & Environment.NewLine & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift Length: " & Environment.NewLine & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine & "." & Environment.NewLine)
+            End If
+
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
 Again2:
-            On Error GoTo Again2
+            On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk2time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
             FTPReq.Method = System.Net.WebRequestMethods.Ftp.UploadFile

@@ -110,12 +110,14 @@ Public Class Form3
         If IsNumeric(TextBox18.Text) Then
             If TextBox18.Text < 0 Then
                 TextBox18.Text = ""
+            Else
+                Dim value As Double
+                value = Convert.ToDecimal(TextBox18.Text)
+                ' Format "#" drops any decimals and leading zeros, so the zeros typed in front are
+                ' kept: 07700900123 is saved as 07700900123.
+                Dim zeros As String = TextBox18.Text.Trim()
+                TextBox18.Text = zeros.Substring(0, zeros.Length - zeros.TrimStart("0"c).Length) & Format(value, "#")
             End If
-            Dim value As Double
-            value = Convert.ToDecimal(TextBox18.Text)
-            ' Format "0" drops any decimals and leading zeros, so 07700900123 is saved as
-            ' 7700900123.
-            TextBox18.Text = Format(value, "0")
         Else
             MsgBox("Cannot Save data as mobile phone number is not numeric. Please enter only numbers in the mobile phone number value box.")
             ' A non-numeric number skips the save and leaves the form open.
@@ -160,7 +162,8 @@ Public Class Form3
             savedataloop = savedataloop + 1
         End While
         exportcustomerdata.Close()
-        On Error GoTo L0
+        ' A failed upload is skipped: the customer is saved in customers/.
+        On Error Resume Next
 L0:
         Dim request As FtpWebRequest = DirectCast(WebRequest.Create("ftp://ftp." & index(1) & "customers/" & index(5) & "/" & customernumberstring & ".customer"), FtpWebRequest)
         request.Credentials = New NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")

@@ -340,7 +340,7 @@ Public Class Form6
 
         'UPDATED THE LAST DELIVERY NUMBER
 
-        index(149) = TextBox48.Text + 1
+        index(149) = Val(TextBox48.Text) + 1
 
         counter = 1
 

@@ -126,10 +126,7 @@ Public Class Form8
       MsgBox("'No Sale' recorded in audit log.")
       'write details to file ... LOGIC: see if file exists. if file exists, open, write && close. if file not exists, create object & add blank, close, write to file
       Dim tdate As Date = Today
-      ' The Date becomes text in the current culture's short date form, and only "/" is removed.
-      ' For example, dd/MM/yyyy gives ddMMyyyy. Under a culture using "." or "-", the separators
-      ' stay in the file names.
-      Dim filedate As String = Replace(tdate, "/", "")
+      Dim filedate As String = tdate.ToString("ddMMyyyy")
       If System.IO.File.Exists("nosale\" + filedate + ".nosale") = False Then
         Dim objFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("nosale\" + filedate + ".nosale", True)
         objFile.Close()
@@ -143,9 +140,9 @@ Public Class Form8
       salerecord.Close()
       'upload new file to website
 ftpup:
-      ' Any error from here on jumps back to ftpup, and both uploads restart from the first. The
-      ' form closes only once both uploads have finished.
-      On Error GoTo ftpup
+      ' A failed upload is skipped, and the form closes: both files keep every line and go up
+      ' whole at the next no sale.
+      On Error Resume Next
       Dim request As FtpWebRequest = DirectCast(WebRequest.Create("ftp://" + "ftp." + index(1) + "/nosale/" + index(5) + "/" + filedate + ".nosale"), FtpWebRequest)
       request.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
       request.Method = WebRequestMethods.Ftp.UploadFile

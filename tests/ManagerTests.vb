@@ -88,6 +88,29 @@ Public Class ManagerTests
     End Sub
 
     <Fact>
+    Public Sub WithoutTheServerNoCodeIsTakenAndNoPasswordIsChangedOrLeftOnDisk()
+        Configure(1, "pos-vendor.example/web/offline/")
+        Act(Sub() ChangePassword("secret", "newpass", "newpass"))
+        Assert.Equal("Store Configuration Password has NOT been updated - please try again.", Body(LastShown()))
+        Assert.Equal("SECRET", File.ReadAllLines(Path.Combine(Server, "passwords", "001.password"))(0))
+        Assert.Empty(Directory.GetFiles(Store, "*.pw"))
+        Act(Sub() F.Form17.Button1.PerformClick())
+        File.Delete(Path.Combine(Server, "passwords", "001.password"))
+        Dim openChangePassword = Sub()
+                                     F.Form1.Button17.PerformClick()
+                                     F.Form10.Button17.PerformClick()
+                                 End Sub
+        For Each screen In {Sub() EnterCode(""), openChangePassword}
+            Act(Sub()
+                    screen()
+                    Assert.False(F.Form9.Visible)
+                    Assert.True(F.Form1.Visible)
+                End Sub)
+            Assert.Equal("The store password could not be downloaded - please try again.", Body(LastShown()))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub StoreConfigurationSavesBoxesAndCheckboxesToTheirLines()
         Act(Sub()
                 EnterCode("secret")

@@ -70,6 +70,33 @@ Public Class ShiftTests
         Assert.StartsWith("You are not currently logged in.", Body(LastShown()))
     End Sub
 
+    ' The server refuses every upload (no such folder): each screen still ends as it does online.
+    <Fact>
+    Public Sub FailedUploadsAreSkippedByCashDropLogInOutAndExit()
+        Configure(1, "pos-vendor.example/web/offline/")
+        Takings("100.00")
+        Act(Sub()
+                CashDrop("30")
+                Assert.True(F.Form1.Visible)
+            End Sub)
+        Assert.StartsWith("Cash Drop CONFIRMED", Body(LastShown()))
+        Assert.Equal("30.00", File.ReadAllText(Path.Combine(Store, "cashdrops", "cashdrop" & Today() & ".info")).Trim())
+        Assert.Contains(File.ReadAllLines(Path.Combine(Store, "sales", Today() & ".breakdown")), Function(l) l.Contains("for value of £30.00. Cashdrop reference number: "))
+        For Each answer In {"You have logged in at: ", "You have logged out at: "}
+            Act(Sub()
+                    LogInOrOut("2", Function(s) s.Button3)
+                    Assert.True(F.Form1.Visible)
+                End Sub)
+            Assert.StartsWith(answer, Body(LastShown()))
+        Next
+        Act(Sub()
+                F.Form1.Button11.PerformClick()
+                Assert.True(F.Form13.Visible)
+                F.Form13.Button3.PerformClick()
+            End Sub, "Yes")
+        Assert.StartsWith("Amount to Cash Drop for the days trading is £70.00", Body(LastShown()))
+    End Sub
+
     <Fact>
     Public Sub KeypadTypesTheAmountAndEnterConfirmsIt()
         Takings("100.00")

@@ -16,13 +16,15 @@ Public Class TillTests
 
     <Fact>
     Public Sub NewCustomersAreSavedUploadedAndNumberedInTurn()
-        For Each number In {"0011", "0012"}
+        ' A negative mobile number is saved blank.
+        For Each customer In {({"0011", "07700900123"}), ({"0012", "-5"})}
+            Dim number = customer(0)
             Act(Sub()
                     F.Form1.Show()
                     F.Form1.Button6.PerformClick()
                     Assert.Equal(number, F.Form3.TextBox11.Text)
                     F.Form3.TextBox12.Text = "Ann"
-                    F.Form3.TextBox18.Text = "07700900123"
+                    F.Form3.TextBox18.Text = customer(1)
                     F.Form3.DateTimePicker1.Value = New Date(1990, 3, 4)
                     F.Form3.Button3.PerformClick()
                     Assert.True(F.Form1.Visible)
@@ -31,9 +33,9 @@ Public Class TillTests
         Next
         Dim saved = File.ReadAllLines(Path.Combine(Store, "customers", "0011.customer"))
         Assert.Equal(998, saved.Length)
-        Assert.Equal({"First Name", "Ann", "7700900123", "0011", "Mr", "04/03/1990", "0"}, {saved(0), saved(11), saved(17), saved(10), saved(23), saved(24), saved(27)})
+        Assert.Equal({"First Name", "Ann", "07700900123", "0011", "Mr", "04/03/1990", "0"}, {saved(0), saved(11), saved(17), saved(10), saved(23), saved(24), saved(27)})
         Assert.Equal(saved, File.ReadAllLines(Path.Combine(Server, "customers", "001", "0011.customer")))
-        Assert.True(File.Exists(Path.Combine(Server, "customers", "001", "0012.customer")))
+        Assert.Equal("", File.ReadAllLines(Path.Combine(Server, "customers", "001", "0012.customer"))(17))
     End Sub
 
     <Fact>
@@ -77,6 +79,35 @@ Public Class TillTests
                 F.Form6.Button1.PerformClick()
                 Assert.True(F.Form1.Visible)
             End Sub)
+        ' With no delivery number yet, adding an item still saves the settings, and the next number is 1.
+        Configure(149, "")
+        Act(Sub()
+                F.Form1.Button8.PerformClick()
+                F.Form6.Button3.PerformClick()
+                F.Form6.Close()
+            End Sub)
+        Assert.Equal("1", File.ReadAllLines(Path.Combine(Store, "storeconfig.cfg"))(148))
+    End Sub
+
+    ' The server refuses every upload (no such folder): the customer and the no sale are kept here
+    ' and each screen goes back to the menu.
+    <Fact>
+    Public Sub FailedUploadsAreSkippedByNewCustomerAndNoSale()
+        Configure(1, "pos-vendor.example/web/offline/")
+        Act(Sub()
+                F.Form1.Show()
+                F.Form1.Button6.PerformClick()
+                F.Form3.TextBox18.Text = "07700900123"
+                F.Form3.Button3.PerformClick()
+                Assert.True(F.Form1.Visible)
+            End Sub)
+        Assert.StartsWith("Give customer their new membership card", Body(LastShown()))
+        Assert.True(File.Exists(Path.Combine(Store, "customers", "0011.customer")))
+        Act(Sub()
+                NoSale(Function() F.Form8.Button17, "offline")
+                Assert.True(F.Form1.Visible)
+            End Sub)
+        Assert.EndsWith("Reason: offline", File.ReadAllLines(Path.Combine(Store, "nosale", Today() & ".nosale")).Last())
     End Sub
 
     Private Sub NoSale(clerk As Func(Of Button), reason As String, Optional password As String = "")
