@@ -8,17 +8,15 @@ Public Class Form17
     Private Sub Form17_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' SEE IF FULL SCREEN SHOULD BE USED OR NOT
-        Dim AASR As System.IO.StreamReader
-        Dim AASC As Integer = 1
-        Dim AASD As String
-        Dim AASE As Integer
-        AASR = New System.IO.StreamReader("storeconfig.cfg")
+        Dim reader As System.IO.StreamReader
+        Dim i As Integer = 1
+        reader = New System.IO.StreamReader("storeconfig.cfg")
 
-        Do While AASR.Peek() >= 0
-            index(AASC) = AASR.ReadLine()
-            AASC = AASC + 1
+        Do While reader.Peek() >= 0
+            index(i) = reader.ReadLine()
+            i = i + 1
         Loop
-        AASR.Close()
+        reader.Close()
         If index(208) = "N" Then
             FormBorderStyle = Windows.Forms.FormBorderStyle.None
         End If
@@ -31,13 +29,7 @@ Public Class Form17
         Dim arrReadingBytes(1023) As Byte
         Dim LocalFileStream As System.IO.FileStream
         Dim intBytesRead As Integer
-        Dim sSiteAddr As String = ""
-        Dim currentrow As Integer = 0
         Dim itemcount As Integer
-        Dim times As Integer = 0
-        Dim count As Integer = 0
-        Dim Key As String = ""
-        Dim linenum As Integer = 0
         Dim ftpRequest As FtpWebRequest
         Dim ftpStream As Stream
         Try
