@@ -1478,7 +1478,6 @@ Continue_with_autoupdate2:
 
             'upload todays sales overview to server as it may not exist due to non sales
             'today or clerks not logging out at the end of the day of trade.
-checkserverthreetime:
             ' A failed upload is skipped: the files stay in sales/ and are sent again at the next upload.
             On Error Resume Next
 

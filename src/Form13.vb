@@ -318,7 +318,6 @@ Public Class Form13
 
                 My.Computer.FileSystem.WriteAllText("sales/" & datebackup & ".breakdown", "Cash drop performed at " & timebackup & " by clerk " & clerkloggedon & " for value of £" & TextBox3.Text & ". Cashdrop reference number: " & PONumber & System.Environment.NewLine, True)
 
-cont:
                 On Error Resume Next
 
                 Dim request2 As System.Net.FtpWebRequest = DirectCast(WebRequest.Create("ftp://ftp." & index(1) & "/salesdata/" & index(5) & "/" & index(5) & datebackup & ".breakdown"), System.Net.FtpWebRequest)

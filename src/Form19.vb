@@ -116,7 +116,6 @@ Public Class Form19
 
             MsgBox("You have logged in at: " & loggedinnow1)
 
-Again:
             ' A failed upload is skipped: the local log keeps every line and goes up whole at the next one.
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk1time" & currmonth & curryear & ".logged")
@@ -188,7 +187,6 @@ Again:
 
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
-Again2:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk1time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -461,7 +459,6 @@ Again2:
             MsgBox("You have logged in at: " & loggedinnow3)
 
 
-Again:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk4time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -532,7 +529,6 @@ Again:
 
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
-Again2:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk4time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -608,7 +604,6 @@ Again2:
 
             MsgBox("You have logged in at: " & loggedinnow3)
 
-Again:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk3time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -678,7 +673,6 @@ Again:
 
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
-Again2:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk3time" & currmonth & curryear & ".logged")
 
@@ -757,7 +751,6 @@ Again2:
 
             MsgBox("You have logged in at: " & loggedinnow2)
 
-Again:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk2time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
@@ -828,7 +821,6 @@ Again:
 
             MsgBox("You have logged out at: " & DateTime.Now & Environment.NewLine & Environment.NewLine & "Shift length: " & iHour & " hours, " & iMinute & " minutes, " & iSecond & " seconds.")
 
-Again2:
             On Error Resume Next
             Dim FTPReq As System.Net.FtpWebRequest = System.Net.FtpWebRequest.Create("ftp://ftp." & index(1) & "/loggedin/" & index(5) & "/clerk2time" & currmonth & curryear & ".logged")
             FTPReq.Credentials = New System.Net.NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")

@@ -164,7 +164,6 @@ Public Class Form3
         exportcustomerdata.Close()
         ' A failed upload is skipped: the customer is saved in customers/.
         On Error Resume Next
-L0:
         Dim request As FtpWebRequest = DirectCast(WebRequest.Create("ftp://ftp." & index(1) & "customers/" & index(5) & "/" & customernumberstring & ".customer"), FtpWebRequest)
         request.Credentials = New NetworkCredential("FTP_USERNAME", "FTP_PASSWORD")
         request.Method = WebRequestMethods.Ftp.UploadFile

@@ -139,7 +139,6 @@ Public Class Form8
       salerecord.WriteLine("No Sale performed by " + clerkname + " at " + TimeOfDay + ". Reason: " + TextBox1.Text)
       salerecord.Close()
       'upload new file to website
-ftpup:
       ' A failed upload is skipped, and the form closes: both files keep every line and go up
       ' whole at the next no sale.
       On Error Resume Next
