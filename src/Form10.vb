@@ -31,12 +31,6 @@ Public Class Form10
         Dim DownLoadStream As System.IO.Stream
         Dim iBytesRead As Integer
         Dim TotBytesRead As Integer
-        Dim strTemp As String = ""
-        Dim iStart As Integer = 0
-        Dim iEnd As Integer = 0
-        Dim sTemp As Integer = 0
-        Dim AppPath As String = ""
-        Dim iStartPos As Integer = 0
 
         Dim request As System.Net.FtpWebRequest
         Try
@@ -160,12 +154,6 @@ Public Class Form10
             Dim DownLoadStream As System.IO.Stream
             Dim iBytesRead As Integer
             Dim TotBytesRead As Integer
-            Dim strTemp As String = ""
-            Dim iStart As Integer = 0
-            Dim iEnd As Integer = 0
-            Dim sTemp As Integer = 0
-            Dim AppPath As String = ""
-            Dim iStartPos As Integer = 0
 
             Dim request As System.Net.FtpWebRequest
             Try

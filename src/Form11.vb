@@ -1,7 +1,6 @@
 Imports System.IO
 Public Class Form11
 
-    Dim passw As String
     Dim index(999) As String
 
     Protected Overrides ReadOnly Property CreateParams As CreateParams

@@ -250,7 +250,6 @@ Public Class Form19
         Dim CLERK2 As Date
         Dim CLERK3 As Date
         Dim CLERK4 As Date
-        Dim lognow As Date
         Dim hours1 As Integer
         Dim hours2 As Integer
         Dim hours3 As Integer
