@@ -440,7 +440,7 @@ Public Class Form19
             log.WriteLine(DateTime.Now)
             log.Close()
 
-            loggedinnow3 = DateTime.Now
+            loggedinnow4 = DateTime.Now
 
             Button5.BackColor = Color.Green
             Button5.Text = index(83) & Environment.NewLine & "has logged in."
@@ -455,7 +455,7 @@ Public Class Form19
             Button8.Visible = False
             Panel1.Visible = False
 
-            MsgBox("You have logged in at: " & loggedinnow3)
+            MsgBox("You have logged in at: " & loggedinnow4)
 
 
             On Error Resume Next
