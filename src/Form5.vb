@@ -12,23 +12,23 @@ Partial Public Class Form5
         ' shown. It is made visible again at the end of this handler.
         Visible = False
         ' Starts at 1, not 0, so slot 0 is never written by this loop.
-        Dim er As Int32 = 1
+        Dim i As Integer = 1
         ' The relative path resolves against the process's current working directory, not the
         ' executable's folder. StreamReader throws if the file cannot be found there.
-        Dim ar As StreamReader = New StreamReader("storeconfig.cfg")
+        Dim reader As StreamReader = New StreamReader("storeconfig.cfg")
         ' Peek returns -1 only at end of stream, so blank lines are still read and stored. This
         ' keeps the numbering aligned even when a setting is empty.
-        While ar.Peek() >= 0
+        While reader.Peek() >= 0
             ' File line N, counting from 1, lands in index(N), so every slot number below is a
             ' line number in storeconfig.cfg. Inserting or removing a line in the file shifts
             ' every later setting. Slots past the file's last line are not cleared here and keep
             ' whatever index held before.
-            index(er) = ar.ReadLine()
-            er = er + 1
+            index(i) = reader.ReadLine()
+            i = i + 1
         End While
         ' All lines are in index by this point, so the file is no longer needed while the controls
         ' are filled.
-        ar.Close()
+        reader.Close()
         ' Only an exact, case-sensitive "N" removes the border. Any other value, including an
         ' empty line, keeps the border style the form already has.
         If index(208) = "N" Then
