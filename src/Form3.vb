@@ -121,7 +121,7 @@ Public Class Form3
         Else
             MsgBox("Cannot Save data as mobile phone number is not numeric. Please enter only numbers in the mobile phone number value box.")
             ' A non-numeric number skips the save and leaves the form open.
-            GoTo thisisindoor
+            GoTo notsaved
         End If
 
         ' Slot n holds TextBoxn's text, labels included. Slot 24 is the title, 25 the birth date,
@@ -178,7 +178,7 @@ Public Class Form3
         Me.Close()
         Form1.Show()
 
-thisisindoor:
+notsaved:
 
     End Sub
 
