@@ -175,7 +175,6 @@ Public Class Form1
 
             Dim oScript, oLink
             oScript = CreateObject("WScript.Shell")
-            oScript = CreateObject("WScript.Shell")
             oLink = oScript.SpecialFolders("Desktop")
 
             oLink = oScript.CreateShortcut(oLink & "\Barbershop POS FINAL.lnk")
@@ -1020,10 +1019,10 @@ Continue_with_autoupdate2:
 
 
 
-        Dim knowledgeBase As Process() = Diagnostics.Process.GetProcessesByName("barbershopupdater")
+        Dim updaterprocesses As Process() = Diagnostics.Process.GetProcessesByName("barbershopupdater")
 
         iCount2 = 0
-        For p As Integer = 0 To (knowledgeBase.Count) - 1
+        For p As Integer = 0 To (updaterprocesses.Count) - 1
             iCount2 = iCount2 + 1
         Next
 
