@@ -24,7 +24,7 @@ Public Class Form13
 
     Private Sub Textbox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
 
             If IsNumeric(TextBox3.Text) Then
                 Dim v As Double
